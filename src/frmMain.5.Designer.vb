@@ -1,0 +1,49 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lstStatus As System.Windows.Forms.ListBox
+    Friend WithEvents lblStatus As dragonGL.dragonGL
+    Friend WithEvents txtCommand As System.Windows.Forms.TextBox
+    Friend WithEvents lblCommand As dragonGL.dragonGL
+    Friend WithEvents btnDeviceConnection As dragonGB.dragonGB
+    Friend WithEvents lblAnalogOutput0 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogOutput0 As System.Windows.Forms.TextBox
+    Friend WithEvents btnAnalogOutput0Reset As dragonGB.dragonGB
+    Friend WithEvents hsbAnalogOutput0 As dragonHSB.dragonHSB
+    Friend WithEvents lblAnalogOutput1 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogOutput1 As System.Windows.Forms.TextBox
+    Friend WithEvents hsbAnalogOutput1 As dragonHSB.dragonHSB
+    Friend WithEvents btnAnalogOutput1Reset As dragonGB.dragonGB
+    Friend WithEvents lblAnalogOutput2 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogOutput2 As System.Windows.Forms.TextBox
+    Friend WithEvents hsbAnalogOutput2 As dragonHSB.dragonHSB
+    Friend WithEvents btnAnalogOutput2Reset As dragonGB.dragonGB
+    Friend WithEvents lblAnalogOutput3 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogOutput3 As System.Windows.Forms.TextBox
+    Friend WithEvents hsbAnalogOutput3 As dragonHSB.dragonHSB
+    Friend WithEvents btnAnalogOutput3Reset As dragonGB.dragonGB
+    Friend WithEvents lblAnalogOutput4 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogOutput4 As System.Windows.Forms.TextBox
+    Friend WithEvents hsbAnalogOutput4 As dragonHSB.dragonHSB
+    Friend WithEvents btnAnalogOutput4Reset As dragonGB.dragonGB
+    Friend WithEvents lblAnalogOutput5 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogOutput5 As System.Windows.Forms.TextBox
+    Friend WithEvents hsbAnalogOutput5 As dragonHSB.dragonHSB
+    Friend WithEvents btnAnalogOutput5Reset As dragonGB.dragonGB
+    Friend WithEvents lblAnalogOutput6 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogOutput6 As System.Windows.Forms.TextBox
+    Friend WithEvents hsbAnalogOutput6 As dragonHSB.dragonHSB
+    Friend WithEvents btnAnalogOutput6Reset As dragonGB.dragonGB
+    Friend WithEvents lblAnalogOutput7 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogOutput7 As System.Windows.Forms.TextBox
+    Friend WithEvents hsbAnalogOutput7 As dragonHSB.dragonHSB
+    Friend WithEvents btnAnalogOutput7Reset As dragonGB.dragonGB
+    Friend WithEvents lblAnalogOutput8 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogOutput8 As System.Windows.Forms.TextBox
+    Friend WithEvents hsbAnalogOutput8 As dragonHSB.dragonHSB
+    Friend WithEvents btnAnalogOutput8Reset As dragonGB.dragonGB
+    Friend WithEvents lblAnalogOutput15 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogOutput15 As System.Windows.Forms.TextBox
+    Friend WithEvents hsbAnalogOutput15 As dragonHSB.dragonHSB
+    Friend WithEvents btnAnalogOutput15Reset As dragonGB.dragonGB
+End Class

@@ -1,0 +1,54 @@
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblAnalogOutput14 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogOutput14 As System.Windows.Forms.TextBox
+    Friend WithEvents hsbAnalogOutput14 As dragonHSB.dragonHSB
+    Friend WithEvents btnAnalogOutput14Reset As dragonGB.dragonGB
+    Friend WithEvents lblAnalogOutput13 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogOutput13 As System.Windows.Forms.TextBox
+    Friend WithEvents hsbAnalogOutput13 As dragonHSB.dragonHSB
+    Friend WithEvents btnAnalogOutput13Reset As dragonGB.dragonGB
+    Friend WithEvents lblAnalogOutput12 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogOutput12 As System.Windows.Forms.TextBox
+    Friend WithEvents hsbAnalogOutput12 As dragonHSB.dragonHSB
+    Friend WithEvents btnAnalogOutput12Reset As dragonGB.dragonGB
+    Friend WithEvents lblAnalogOutput11 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogOutput11 As System.Windows.Forms.TextBox
+    Friend WithEvents hsbAnalogOutput11 As dragonHSB.dragonHSB
+    Friend WithEvents btnAnalogOutput11Reset As dragonGB.dragonGB
+    Friend WithEvents lblAnalogOutput10 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogOutput10 As System.Windows.Forms.TextBox
+    Friend WithEvents hsbAnalogOutput10 As dragonHSB.dragonHSB
+    Friend WithEvents btnAnalogOutput10Reset As dragonGB.dragonGB
+    Friend WithEvents lblAnalogOutput9 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogOutput9 As System.Windows.Forms.TextBox
+    Friend WithEvents hsbAnalogOutput9 As dragonHSB.dragonHSB
+    Friend WithEvents btnAnalogOutput9Reset As dragonGB.dragonGB
+    Friend WithEvents lblAnalogInput0 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogInput0 As System.Windows.Forms.TextBox
+    Friend WithEvents btnAnalogInput0Read As dragonGB.dragonGB
+    Friend WithEvents lblAnalogInput1 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogInput1 As System.Windows.Forms.TextBox
+    Friend WithEvents btnAnalogInput1Read As dragonGB.dragonGB
+    Friend WithEvents lblAnalogInput2 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogInput2 As System.Windows.Forms.TextBox
+    Friend WithEvents btnAnalogInput2Read As dragonGB.dragonGB
+    Friend WithEvents lblAnalogInput3 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogInput3 As System.Windows.Forms.TextBox
+    Friend WithEvents btnAnalogInput3Read As dragonGB.dragonGB
+    Friend WithEvents lblAnalogInput4 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogInput4 As System.Windows.Forms.TextBox
+    Friend WithEvents btnAnalogInput4Read As dragonGB.dragonGB
+    Friend WithEvents lblAnalogInput5 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogInput5 As System.Windows.Forms.TextBox
+    Friend WithEvents btnAnalogInput5Read As dragonGB.dragonGB
+    Friend WithEvents lblAnalogInput6 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogInput6 As System.Windows.Forms.TextBox
+    Friend WithEvents btnAnalogInput6Read As dragonGB.dragonGB
+    Friend WithEvents lblAnalogInput7 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogInput7 As System.Windows.Forms.TextBox
+    Friend WithEvents btnAnalogInput7Read As dragonGB.dragonGB
+    Friend WithEvents lblAnalogInput8 As dragonGL.dragonGL
+    Friend WithEvents txtAnalogInput8 As System.Windows.Forms.TextBox
+End Class

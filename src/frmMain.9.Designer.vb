@@ -1,0 +1,56 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblDigitalOutput4 As dragonGL.dragonGL
+    Friend WithEvents txtDigitalOutput4 As System.Windows.Forms.TextBox
+    Friend WithEvents btnDigitalOutput4Clear As dragonGB.dragonGB
+    Friend WithEvents btnDigitalOutput11Set As dragonGB.dragonGB
+    Friend WithEvents lblDigitalOutput11 As dragonGL.dragonGL
+    Friend WithEvents txtDigitalOutput11 As System.Windows.Forms.TextBox
+    Friend WithEvents btnDigitalOutput11Clear As dragonGB.dragonGB
+    Friend WithEvents btnDigitalOutput10Set As dragonGB.dragonGB
+    Friend WithEvents lblDigitalOutput10 As dragonGL.dragonGL
+    Friend WithEvents txtDigitalOutput10 As System.Windows.Forms.TextBox
+    Friend WithEvents btnDigitalOutput10Clear As dragonGB.dragonGB
+    Friend WithEvents btnDigitalOutput9Set As dragonGB.dragonGB
+    Friend WithEvents lblDigitalOutput9 As dragonGL.dragonGL
+    Friend WithEvents txtDigitalOutput9 As System.Windows.Forms.TextBox
+    Friend WithEvents btnDigitalOutput9Clear As dragonGB.dragonGB
+    Friend WithEvents btnDigitalOutput8Set As dragonGB.dragonGB
+    Friend WithEvents lblDigitalOutput8 As dragonGL.dragonGL
+    Friend WithEvents txtDigitalOutput8 As System.Windows.Forms.TextBox
+    Friend WithEvents btnDigitalOutput8Clear As dragonGB.dragonGB
+    Friend WithEvents btnDigitalOutput15Set As dragonGB.dragonGB
+    Friend WithEvents lblDigitalOutput15 As dragonGL.dragonGL
+    Friend WithEvents txtDigitalOutput15 As System.Windows.Forms.TextBox
+    Friend WithEvents btnDigitalOutput15Clear As dragonGB.dragonGB
+    Friend WithEvents btnDigitalOutput14Set As dragonGB.dragonGB
+    Friend WithEvents lblDigitalOutput14 As dragonGL.dragonGL
+    Friend WithEvents txtDigitalOutput14 As System.Windows.Forms.TextBox
+    Friend WithEvents btnDigitalOutput14Clear As dragonGB.dragonGB
+    Friend WithEvents btnDigitalOutput13Set As dragonGB.dragonGB
+    Friend WithEvents lblDigitalOutput13 As dragonGL.dragonGL
+    Friend WithEvents txtDigitalOutput13 As System.Windows.Forms.TextBox
+    Friend WithEvents btnDigitalOutput13Clear As dragonGB.dragonGB
+    Friend WithEvents btnDigitalOutput12Set As dragonGB.dragonGB
+    Friend WithEvents lblDigitalOutput12 As dragonGL.dragonGL
+    Friend WithEvents txtDigitalOutput12 As System.Windows.Forms.TextBox
+    Friend WithEvents btnDigitalOutput12Clear As dragonGB.dragonGB
+    Friend WithEvents grpAnalogInputs As System.Windows.Forms.GroupBox
+    Friend WithEvents grpAnalogOutputs As System.Windows.Forms.GroupBox
+    Friend WithEvents grpDigitalInputs As System.Windows.Forms.GroupBox
+    Friend WithEvents grpDigitalOutputs As System.Windows.Forms.GroupBox
+    Friend WithEvents grpPockelsCells As System.Windows.Forms.GroupBox
+    Friend WithEvents grpShutters As System.Windows.Forms.GroupBox
+    Friend WithEvents grpGalvanometers As System.Windows.Forms.GroupBox
+    Friend WithEvents grpPMTs As System.Windows.Forms.GroupBox
+    Friend WithEvents Lasers As System.Windows.Forms.GroupBox
+    Friend WithEvents btnGetI2CErrorStatus As dragonGB.dragonGB
+    Friend WithEvents cboPockelsCell1Source As System.Windows.Forms.ComboBox
+    Friend WithEvents cboPockelsCell0Source As System.Windows.Forms.ComboBox
+    Friend WithEvents lblPockelsCell1Source As dragonGL.dragonGL
+    Friend WithEvents lblPockelsCell0Source As dragonGL.dragonGL
+    Friend WithEvents cboDualScanGalvoXSource As System.Windows.Forms.ComboBox
+    Friend WithEvents lblDualScanGalvoXSource As dragonGL.dragonGL
+    Friend WithEvents cboUncagingGalvoYSource As System.Windows.Forms.ComboBox
+End Class
