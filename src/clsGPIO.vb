@@ -295,14 +295,14 @@ Public Class clsGPIO
         End Try
     End Sub
 
-    Public Sub SetShutterSource(ByVal shutterSelect As Integer, ByVal source As Integer)
+    Public Sub SetShutterSource(ByVal iChan As Integer, ByVal source As Integer)
         'Sets the board shutter analog signal source (valid output values are 0-7 or none)
         Try
             'Send command
             If (source = -1) Then
-                SendCommand(Cmd.Shutter & " " & shutterSelect, True)
+                SendCommand(Cmd.Shutter & " " & iChan, True)
             Else
-                SendCommand(Cmd.Shutter & " " & shutterSelect & " " & source, True)
+                SendCommand(Cmd.Shutter & " " & iChan & " " & source, True)
             End If
         Catch ex As Exception
             MsgBox(ex.Message & vbCrLf & ex.StackTrace)
