@@ -1,6 +1,6 @@
 # make test: builds the program, its stand-ins and its tests, and runs every test under Xvfb.
 # make run:  builds the program and its stand-ins and starts it under Mono.
-RUNNER := $(HOME)/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
+RUNNER := $(or $(NUGET_PACKAGES),$(HOME)/.nuget/packages)/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 FTD2XX := stubs/ftd2xx/libftd2xx.so
 export LD_LIBRARY_PATH := $(CURDIR)/stubs/ftd2xx
 
