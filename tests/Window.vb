@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Runs the program's window for the tests. frmMain's default instance belongs to the thread that
 ''' first asks for it, so one thread makes it, shows it (its Load runs), and carries every step.
