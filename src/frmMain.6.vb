@@ -102,9 +102,10 @@ Partial Public Class frmMain
     Private Sub btnGetDigitalInputAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetDigitalInputAll.Click
         Try
             Dim n As Integer
-            ' Channels 0 to 15 are read in order. strDigitalInputSelect is left as it was, and an
-            ' exception on one channel stops the later reads.
+            ' Channels 0 to 15 are read in order, each into its own box through
+            ' strDigitalInputSelect. An exception on one channel stops the later reads.
             For n = 0 To 15
+                strDigitalInputSelect = "btnDigitalInput" & n & "Read"
                 ' GetDigitalInput takes a Byte; n never exceeds 15, so the conversion cannot
                 ' overflow.
                 clsGP.GetDigitalInput(CType(n, Byte))

@@ -45,12 +45,19 @@ Public Class DigitalTests
     End Sub
 
     <Fact>
-    Public Sub ReadAllReadsChannelsZeroToFifteenInOrder()
+    Public Sub ReadAllReadsChannelsZeroToFifteenInOrderEachIntoItsOwnBox()
         OnWindow(
             Sub(f)
                 Connected(f)
+                Click(f.btnDigitalOutputClearAll)
+                Click(f.btnDigitalOutput2Set)
+                Click(f.btnDigitalOutput9Set)
+                f.lstStatus.Items.Clear()
                 Click(f.btnGetDigitalInputAll)
                 Assert.Equal(Channels("Di {0}"), Sent(f))
+                For n As Integer = 0 To 15
+                    Assert.Equal(If(n = 2 OrElse n = 9, "1", "0"), Find(f, "txtDigitalInput" & n).Text)
+                Next
             End Sub)
     End Sub
 
