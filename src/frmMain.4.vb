@@ -31,15 +31,15 @@ Partial Public Class frmMain
 
         Try
             If btnQueryDigitalInputs.ButtonText = "Query Digital Inputs" Then
+                ' The box's value is used as the timer interval in milliseconds. Text that is not
+                ' a number, or a value of zero or less, throws here, before the button changes, so
+                ' the button still reads "Query Digital Inputs".
+                tmrQueryDigitalInputs.Interval = CInt(txtQueryDigitalInputsFrequency.Text)
                 btnQueryDigitalInputs.ButtonText = "Abort"
                 ChangeButtonColor("ON", btnQueryDigitalInputs)
 
                 ' The tick count starts from zero on each start, not on each stop.
                 intQueryDigitalInputsCount = 0
-                ' The box's value is used as the timer interval in milliseconds. Text that is not
-                ' a number, or a value of zero or less, throws before the timer starts, so the
-                ' button is left reading "Abort".
-                tmrQueryDigitalInputs.Interval = CInt(txtQueryDigitalInputsFrequency.Text)
                 tmrQueryDigitalInputs.Enabled = True
             Else
                 ' Stopping the timer keeps the count shown so the number of polls can still be
