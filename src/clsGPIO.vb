@@ -77,8 +77,7 @@ Public Class clsGPIO
         'Queries the board for the current stage firmware version
         Try
             'Send command
-            Dim c As String = Cmd.FirmwareVersion
-            SendCommand(c, True)
+            SendCommand(Cmd.FirmwareVersion, True)
         Catch ex As Exception
             MsgBox(ex.Message & vbCrLf & ex.StackTrace)
         End Try
