@@ -311,7 +311,6 @@ Partial Public Class frmMain
                     ' With no selection, SelectedItem is Nothing and this line throws into the
                     ' catch below.
                     Dim strItem As String = lstStatus.SelectedItem.ToString
-                    Dim intLen As Integer = lstStatus.SelectedItem.ToString.Length
                     Dim intPad As Integer = 80
 
                     ' The result goes after a row of dots: "Connect" (7 chars) gets 73 dots to
