@@ -108,7 +108,7 @@ Partial Public Class frmMain
                 strDigitalInputSelect = "btnDigitalInput" & n & "Read"
                 ' GetDigitalInput takes a Byte; n never exceeds 15, so the conversion cannot
                 ' overflow.
-                clsGP.GetDigitalInput(CType(n, Byte))
+                clsGP.GetDigitalInput(n)
             Next
 
         Catch ex As Exception
